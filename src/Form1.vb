@@ -63,7 +63,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
-        TextBox1.Text = " 1370-1507 yılları arasında, Ege kıyılarından Orta Asya'ya ve Hint Okyanusu'na kadar uzanan geniş topraklar üzerinde hüküm sürmüş büyük bir Türk devletidir. Hakim olduğu topraklardan en büyük bölgesel güç olduğu anlaşılır. "
+        TextBox1.Text = " 1227-1502 yılları arasında, Karadeniz ile Hazar Denizi arasında yaşamış bir Türk devletidir. Yaklaşık üç asır Asya'da hakim güç olmuştur. "
     End Sub
 
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
@@ -71,7 +71,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
-        TextBox1.Text = " 1227-1502 yılları arasında, Karadeniz ile Hazar Denizi arasında yaşamış bir Türk devletidir. Yaklaşık üç asır Asya'da hakim güç olmuştur. "
+        TextBox1.Text = " 1370-1507 yılları arasında, Ege kıyılarından Orta Asya'ya ve Hint Okyanusu'na kadar uzanan geniş topraklar üzerinde hüküm sürmüş büyük bir Türk devletidir. Hakim olduğu topraklardan en büyük bölgesel güç olduğu anlaşılır. "
     End Sub
 
     Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
